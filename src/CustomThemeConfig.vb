@@ -22,8 +22,8 @@ Public Class CustomThemeConfig
         Form1.Label1.BackColor = ColorDialog2.Color
         Form1.Label1.ForeColor = ColorDialog1.Color
 
-        My.Settings.BackgroundSELRIROLabel = Me.Label1.BackColor
-        My.Settings.ForegroundSELRIROLabel = Me.Label1.ForeColor
+        My.Settings.BackgroundTMAFELabel = Me.Label1.BackColor
+        My.Settings.ForegroundTMAFELabel = Me.Label1.ForeColor
         My.Settings.Save()
 
         MsgBox("Your settings have been applied!", vbInformation)
@@ -33,10 +33,10 @@ Public Class CustomThemeConfig
     ''' The preview and checkboxes start from the saved settings.
     ''' </summary>
     Private Sub CustomThemeConfig_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Label1.BackColor = My.Settings.BackgroundSELRIROLabel
-        Me.Label1.ForeColor = My.Settings.ForegroundSELRIROLabel
+        Me.Label1.BackColor = My.Settings.BackgroundTMAFELabel
+        Me.Label1.ForeColor = My.Settings.ForegroundTMAFELabel
 
-        If My.Settings.SELRIROLabelEnabled = True Then
+        If My.Settings.TMAFELabelEnabled = True Then
             Me.SELRIROLabelCheckbox.Checked = True
         Else
             Me.SELRIROLabelCheckbox.Checked = False
@@ -58,8 +58,8 @@ Public Class CustomThemeConfig
         Me.Label1.ForeColor = Color.White
         Form1.Label1.BackColor = Color.FromArgb(224, 202, 227)
         Form1.Label1.ForeColor = Color.White
-        My.Settings.BackgroundSELRIROLabel = Color.FromArgb(224, 202, 227)
-        My.Settings.ForegroundSELRIROLabel = Color.White
+        My.Settings.BackgroundTMAFELabel = Color.FromArgb(224, 202, 227)
+        My.Settings.ForegroundTMAFELabel = Color.White
         My.Settings.Save()
 
         MsgBox("Default colors restored! The configuration for the SELRIRO label has been saved.", vbInformation)
@@ -80,11 +80,11 @@ Public Class CustomThemeConfig
         End If
 
         If Me.SELRIROLabelCheckbox.Checked = True Then
-            My.Settings.SELRIROLabelEnabled = True
+            My.Settings.TMAFELabelEnabled = True
             My.Settings.Save()
             Form1.Label1.Show()
         Else
-            My.Settings.SELRIROLabelEnabled = False
+            My.Settings.TMAFELabelEnabled = False
             Form1.Label1.Hide()
             My.Settings.Save()
         End If

@@ -158,6 +158,7 @@ Public Class FindGame
     Private Sub PlaySystemSound()
         Try
             Dim player As New System.Media.SoundPlayer("C:\Windows\Media\chimes.wav")
+            player.Load()
             player.Play()
         Catch ex As Exception
             MsgBox("Failed to play sound: " & ex.Message)
@@ -166,6 +167,7 @@ Public Class FindGame
     Private Sub PlaySystemSound2()
         Try
             Dim player As New System.Media.SoundPlayer("C:\Windows\Media\chord.wav")
+            player.Load()
             player.Play()
         Catch ex As Exception
             MsgBox("Failed to play sound: " & ex.Message)
