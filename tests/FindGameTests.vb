@@ -87,4 +87,29 @@ Public Class FindGameTests
                    Next
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SettingsLeftAtTheirDefaultsAreSavedWithTheirValues()
+        Ui.Run(Sub()
+                   ' A new user's first session: no settings file (Mono's provider names its folder once it has
+                   ' loaded), the main window reads the theme, and the settings are saved as on exit.
+                   MySettings.Default.Reload()
+                   Assert.NotNull(MySettings.Default.HighScoreFind)
+                   Dim provider = Type.GetType("System.Configuration.CustomizableFileSettingsProvider, System")
+                   Dim folder = CStr(provider.GetField("userLocalPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing))
+                   IO.File.Delete(IO.Path.Combine(folder, "user.config"))
+                   MySettings.Default.Reload()
+
+                   MyProject.Forms.Form1.Show()
+                   MySettings.Default.Save()
+                   MySettings.Default.Reload()
+                   Assert.Equal("0", MySettings.Default.HighScoreFind)
+                   Assert.Equal(Color.FromArgb(224, 202, 227).ToArgb(), MySettings.Default.BackgroundTMAFELabel.ToArgb())
+                   Assert.Equal(Color.White.ToArgb(), MySettings.Default.ForegroundTMAFELabel.ToArgb())
+                   Dim game = OpenGame()
+                   Assert.Equal("0", game.HighScore.Text)
+                   game.Close()
+                   Assert.True(game.IsDisposed)
+               End Sub)
+    End Sub
 End Class
