@@ -13,14 +13,14 @@ Public Class CustomThemeConfig
     End Sub
 
     ''' <summary>
-    ''' Pick both colours before applying, as the form's note says: the main window takes them from
-    ''' the dialogs, while the saved settings take them from the preview.
+    ''' The main window and the saved settings both take the preview's colours, so a colour that was
+    ''' not picked keeps its current value.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The preview shows the main window's current text.
         Me.Label1.Text = Form1.Label1.Text
-        Form1.Label1.BackColor = ColorDialog2.Color
-        Form1.Label1.ForeColor = ColorDialog1.Color
+        Form1.Label1.BackColor = Me.Label1.BackColor
+        Form1.Label1.ForeColor = Me.Label1.ForeColor
 
         My.Settings.BackgroundTMAFELabel = Me.Label1.BackColor
         My.Settings.ForegroundTMAFELabel = Me.Label1.ForeColor

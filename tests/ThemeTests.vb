@@ -37,6 +37,12 @@ Public Class ThemeTests
                    theme = OpenTheme()
                    Assert.Equal(Color.FromArgb(0, 0, 128).ToArgb(), theme.Label1.BackColor.ToArgb())
                    Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), theme.Label1.ForeColor.ToArgb())
+
+                   ' Applied again with no colour picked: the main window keeps the saved colours.
+                   Ui.Answer(Ui.Box(said))
+                   theme.Button1.PerformClick()
+                   Assert.Equal(Color.FromArgb(0, 0, 128).ToArgb(), main.Label1.BackColor.ToArgb())
+                   Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), main.Label1.ForeColor.ToArgb())
                End Sub)
     End Sub
 
