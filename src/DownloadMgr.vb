@@ -2,8 +2,8 @@ Imports System.Net
 Imports System.ComponentModel
 
 ''' <summary>
-''' Keeps one list row per link and downloads one file at a time; client and activeitem always refer
-''' to the most recently started download.
+''' Keeps one list row per link; client and activeitem always refer to the most recently started
+''' download, and each download's events update the row that it was started for.
 ''' </summary>
 Public Class DownloadMgr
     Private WithEvents client As WebClient
@@ -51,10 +51,10 @@ Public Class DownloadMgr
             client = New WebClient()
             AddHandler client.DownloadProgressChanged, AddressOf client_DownloadProgressChanged
             AddHandler client.DownloadFileCompleted, AddressOf client_DownloadFileCompleted
-            ' Set before the download starts so the progress and completion handlers update this
-            ' row.
+            ' The row goes with the download, so its progress and completion handlers update this
+            ' row even when another download starts.
             activeitem = selectedItem
-            client.DownloadFileAsync(New Uri(fileUrl), fullPath)
+            client.DownloadFileAsync(New Uri(fileUrl), fullPath, selectedItem)
             selectedItem.SubItems(1).Text = "Downloading..."
             StatusLabel.Text = "Downloading to: " & fullPath
         Catch ex As Exception
@@ -66,27 +66,30 @@ Public Class DownloadMgr
 
 
     Private Sub client_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
-        If activeitem IsNot Nothing Then
+        Dim row As ListViewItem = e.UserState
+        If row IsNot Nothing Then
             If e.Cancelled Then
-                activeitem.SubItems(1).Text = "Canceled"
+                row.SubItems(1).Text = "Canceled"
             ElseIf e.Error Is Nothing Then
-                activeitem.SubItems(1).Text = "Done"
+                row.SubItems(1).Text = "Done"
                 StatusLabel.Text = "Download complete."
             Else
-                activeitem.SubItems(1).Text = "Failed"
+                row.SubItems(1).Text = "Failed"
                 MessageBox.Show("Error: " & e.Error.Message)
             End If
-            ' Cleared so that events arriving after completion change no row.
-            activeitem = Nothing
+            ' Cleared so that Stop changes no row once the latest download has ended.
+            If row Is activeitem Then activeitem = Nothing
         End If
+        CType(sender, WebClient).Dispose()
     End Sub
 
 
     Private Sub client_DownloadProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs)
-        If activeitem IsNot Nothing Then
+        Dim row As ListViewItem = e.UserState
+        If row IsNot Nothing Then
             ' Integer division gives whole KB, so 5000 bytes shows "4".
-            activeitem.SubItems(2).Text = (e.BytesReceived \ 1024).ToString()
-            activeitem.SubItems(1).Text = "Downloading... " & e.ProgressPercentage & "%"
+            row.SubItems(2).Text = (e.BytesReceived \ 1024).ToString()
+            row.SubItems(1).Text = "Downloading... " & e.ProgressPercentage & "%"
         End If
     End Sub
 

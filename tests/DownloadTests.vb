@@ -132,6 +132,21 @@ Public Class DownloadTests
     End Sub
 
     <Fact>
+    Public Sub TwoDownloadsAtOnceEachUpdateTheirOwnRow()
+        Ui.Run(Sub()
+                   Dim manager = OpenManager()
+                   Add(manager, "Slow", site & "slow.bin")
+                   Add(manager, "My song", site & "song.bin")
+                   InFolder(manager, 0, manager.ToolStripButton1)
+                   Ui.WaitFor(Function() Cells(manager, 0)(1).StartsWith("Downloading... "))
+                   InFolder(manager, 1, manager.ToolStripButton1)
+                   releaseSlow.Set()
+                   Ui.WaitFor(Function() Cells(manager, 0)(1) = "Done" AndAlso Cells(manager, 1)(1) = "Done")
+                   Assert.Equal({"9", "4"}, {Cells(manager, 0)(2), Cells(manager, 1)(2)})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StopCancelsTheRunningDownload()
         Ui.Run(Sub()
                    Dim manager = OpenManager()
