@@ -7,6 +7,7 @@ Public Class FindGame
     Public Shared Function ExtractIconEx(lpszFile As String, nIconIndex As Integer, phiconLarge As IntPtr(), phiconSmall As IntPtr(), nIcons As Integer) As Integer
     End Function
     Private Declare Function mciSendString Lib "winmm.dll" (ByVal lpstrCommand As String, ByVal lpstrReturnString As StringBuilder, ByVal uReturnLength As Integer, ByVal hwndCallback As IntPtr) As Integer
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 
     ''' <summary>
     ''' Passing -1 with no output arrays makes ExtractIconEx return the number of icons in the file,
@@ -23,8 +24,12 @@ Public Class FindGame
         Dim phiconLarge(0) As IntPtr
         Dim phiconSmall(0) As IntPtr
         Dim count = ExtractIconEx(dllPath, index, phiconLarge, phiconSmall, 1)
+        DestroyIcon(phiconSmall(0))
         If phiconLarge(0) = IntPtr.Zero Then Return Nothing
-        Return Icon.FromHandle(phiconLarge(0))
+        ' The copy owns a handle of its own, so the extracted one is destroyed here.
+        Dim extracted As Icon = CType(Icon.FromHandle(phiconLarge(0)).Clone(), Icon)
+        DestroyIcon(phiconLarge(0))
+        Return extracted
     End Function
 
     Private Sub FindGame_Load(sender As Object, e As EventArgs) Handles MyBase.Load
