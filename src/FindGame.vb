@@ -115,6 +115,8 @@ Public Class FindGame
     End Function
     Private Sub Icon_Click(sender As Object, e As EventArgs)
         Dim clickedBox As PictureBox = CType(sender, PictureBox)
+        ' Once the icon is found, clicks wait for the round that Timer2 loads next.
+        If Timer2.Enabled Then Exit Sub
 
         Form1.TimerGame2.Start()
         If clickedBox.Tag = "correct" Then

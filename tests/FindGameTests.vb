@@ -40,8 +40,11 @@ Public Class FindGameTests
         Ui.Run(Sub()
                    Dim game = OpenGame()
                    Dim said As New List(Of String)
-                   Ui.Answer(Ui.Box(said))
-                   Ui.ClickOn(Board(game).Single(Function(b) CStr(b.Tag) = "correct"))
+                   Ui.Answer(Ui.Box(said), Ui.Box(said))
+                   ' Clicked twice, as a double-click does: the second click scores nothing.
+                   Dim found = Board(game).Single(Function(b) CStr(b.Tag) = "correct")
+                   Ui.ClickOn(found)
+                   Ui.ClickOn(found)
                    Assert.Equal("Correct! You found the icon!", game.lblStatus.Text)
                    Assert.Equal("1000", game.lblScore.Text)
                    Assert.StartsWith("Failed to play sound: ", Assert.Single(said))
