@@ -68,12 +68,11 @@ Public Class BlobSingsForm
             End If
         End If
         If ListBox1.SelectedIndex >= 0 Then
-            Dim customName As String = ListBox1.SelectedItem.ToString()
-            Dim massString As String = ListBox1.SelectedItems(0).ToString()
+            Dim songName As String = ListBox1.SelectedItems(0).ToString()
             ' Matching is on the exact item text in the designer list, including the en dash in
             ' "Cindy – Traditional". Renaming an item there makes Sing do nothing for it. Numbers
             ' 1–20 follow the list order.
-            Select Case massString
+            Select Case songName
                 Case "Daisy Bell - Harry Dare"
                     Form1.SingMain(1)
                 Case "Hello Ma Baby - Joe Howard"
