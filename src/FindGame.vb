@@ -23,7 +23,7 @@ Public Class FindGame
     Function ExtractIconFromDll(ByVal dllPath As String, ByVal index As Integer) As Icon
         Dim phiconLarge(0) As IntPtr
         Dim phiconSmall(0) As IntPtr
-        Dim count = ExtractIconEx(dllPath, index, phiconLarge, phiconSmall, 1)
+        ExtractIconEx(dllPath, index, phiconLarge, phiconSmall, 1)
         DestroyIcon(phiconSmall(0))
         If phiconLarge(0) = IntPtr.Zero Then Return Nothing
         ' The copy owns a handle of its own, so the extracted one is destroyed here.
@@ -107,7 +107,7 @@ Public Class FindGame
             If checkIcon Is Nothing Then Return False
             ' Converting to a bitmap is the check itself; any exception here marks the index
             ' invalid.
-            Dim bmp = checkIcon.ToBitmap()
+            checkIcon.ToBitmap()
             Return True
         Catch
             Return False
